@@ -538,7 +538,7 @@ Module Module1
         ' Non-probe LP ranges are the HP ranges times the factor the probe divides by at 500, so
         ' the probe table yields LP ranges. If Transmitter matches neither string, a non-probe
         ' keeps the flows of the last run.
-        If Not (Primaryelement = "DFC-P10 Probe") And Transmitter = "LP-4.5 bar abs max" Then
+        If Not (Primaryelement = "DFC-P10 Probe") And Transmitter = "LP-4.5bar abs max" Then
             VeryLowFlow = 65000 * m * (0.5669467095138409)
             LowFlow = 200000 * m * (0.5669467095138409)
             MediumFlow = 650000 * m * (0.5669467095138409)
