@@ -1,0 +1,33 @@
+Imports System.Globalization
+Imports System.Threading
+
+''' <summary>
+''' Opens the program's own default instance of Form1, as My.Application does, and closes it after
+''' the test. Numbers are written and read in the invariant culture.
+''' </summary>
+Public MustInherit Class MainWindowTest
+    Implements IDisposable
+
+    Protected ReadOnly Main As Form1
+
+    Protected Sub New()
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Main = Global.WindowsApplication1.My.MyProject.Forms.Form1
+        Main.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
+    End Sub
+
+    Protected Shared Sub Choose(list As ComboBox, text As String)
+        list.SelectedIndex = list.Items.IndexOf(text)
+    End Sub
+
+    ''' <summary>A label shows its value with two decimals.</summary>
+    Protected Shared Sub AssertShows(expected As Double, label As Label)
+        Assert.InRange(CDbl(label.Text), expected - 0.0051, expected + 0.0051)
+    End Sub
+End Class
