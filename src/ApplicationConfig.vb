@@ -34,7 +34,7 @@ Module ApplicationConfig
 			Version = System.Version.Parse("1.12.0.0")
 
 			' ApplicationConfigFile.xml is read from the folder of the executing assembly
-			Dim tempFolder As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().CodeBase())
+			Dim tempFolder As String = Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase()).LocalPath)
 			If tempFolder.StartsWith("file:\") Then
 				tempFolder = tempFolder.Substring(6)
 			End If

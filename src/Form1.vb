@@ -308,6 +308,12 @@ Partial Public Class Form1
         Call Form2.Show()
     End Sub
 
+    Private Sub UserAndCompanyDataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserAndCompanyDataToolStripMenuItem.Click
+        Using dialog As New UserAndCompanyData
+            dialog.ShowDialog()
+        End Using
+    End Sub
+
     Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
         Me.Close()
     End Sub

@@ -167,7 +167,7 @@ Module UserAndCompanyDataModule
     Public Function GetCurrentPath() As String
         Dim currentPath As String = String.Empty
         Try
-            currentPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().CodeBase)
+            currentPath = System.IO.Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath)
             If currentPath.StartsWith("file:\") Then
                 currentPath = currentPath.Substring(6)
             End If
