@@ -2,7 +2,7 @@ Imports System.Globalization
 Imports System.Threading
 
 ''' <summary>
-''' Opens the program's own default instance of Form1, as My.Application does, and closes it after
+''' Reads the branding and opens the program's own default instance of Form1, as My.Application does, and closes it after
 ''' the test. Numbers are written and read in the invariant culture.
 ''' </summary>
 Public MustInherit Class MainWindowTest
@@ -12,6 +12,8 @@ Public MustInherit Class MainWindowTest
 
     Protected Sub New()
         Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        ' The splash screen reads the branding before the main window opens.
+        ApplicationConfig.ReadDetailsFromApplicationConfig()
         Main = Global.WindowsApplication1.My.MyProject.Forms.Form1
         Main.Show()
     End Sub
