@@ -445,7 +445,7 @@ Module Module1
             End If
 
             If PipeInsideDiameter > 100 Then
-                u = 1263 / ((PipeInsideDiameter) ^ 2 * 3.15159 / 4)
+                u = 1263 / ((PipeInsideDiameter) ^ 2 * 3.14159 / 4)
             End If
 
             ' m2 is the free area scaled by 4/π, in mm². The 50 mm bore gives 1636.8, and a 28.5

@@ -24,6 +24,12 @@ Public Class FlowCalculationTests
         Main.TextBox1.Text = "50"
         Main.Button2.PerformClick()
         AssertShows(592.5339, Main.Label18)
+
+        ' 150 mm: the probe covers 1263 of the 17671.4 mm² bore, so the free area 150² · (1 − 0.0715)
+        ' = 20891.9 lies between 20473 and 24184 and gives 4716.4 kg/h, times 1.2929.
+        Main.TextBox1.Text = "150"
+        Main.Button2.PerformClick()
+        AssertShows(6097.8427, Main.Label18)
     End Sub
 
     <Fact>
