@@ -2,8 +2,8 @@ Imports System.Globalization
 Imports System.Threading
 
 ''' <summary>
-''' Reads the branding and opens the program's own default instance of Form1, as My.Application does, and closes it after
-''' the test. Numbers are written and read in the invariant culture.
+''' Reads the branding and opens the program's own default instance of Form1, as My.Application
+''' does, and closes it after the test. Numbers are written and read in the invariant culture.
 ''' </summary>
 Public MustInherit Class MainWindowTest
     Implements IDisposable
