@@ -80,6 +80,7 @@ Module UserAndCompanyDataModule
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -162,6 +163,7 @@ Module UserAndCompanyDataModule
         nodeList.Item(9).InnerText = State
         nodeList.Item(10).InnerText = Phone
         nodeList.Item(11).InnerText = CompanyFax
+        nodeList.Item(12).InnerText = YEF.ToString
         Xdoc.Save(currentPath)
     End Sub
     Public Function GetCurrentPath() As String

@@ -97,6 +97,7 @@ Public Class UserAndCompanyData
         State = UserAndCompanyTabControl.TabPages(1).Controls(5).Text
         Phone = UserAndCompanyTabControl.TabPages(1).Controls(6).Text
         CompanyFax = UserAndCompanyTabControl.TabPages(1).Controls(7).Text
+        YEF = UserAndCompanyDataModule.YEF
         CustCompany1 = UserAndCompanyTabControl.TabPages(2).Controls(0).Text
         CustCompany2 = UserAndCompanyTabControl.TabPages(2).Controls(1).Text
         CustName = UserAndCompanyTabControl.TabPages(2).Controls(2).Text

@@ -33,6 +33,18 @@ Public Class UserAndCompanyDataTests
 
     <Fact>
     Public Sub SaveWritesTheUserDataThatTheNextStartReadsBack()
+        ' A file without the User node can't be saved to, and the user is told.
+        File.WriteAllText(DataFile, "<Data />")
+        Dim message As Form = Nothing
+        EditInDialog(Sub(dialog)
+                         OnModal(Sub() dialog.btnSave.PerformClick(),
+                                 Sub(box)
+                                     message = box
+                                     box.Close()
+                                 End Sub)
+                         dialog.btnCancel.PerformClick()
+                     End Sub)
+        Assert.NotNull(message)
         File.Delete(DataFile)
         Try
             EditInDialog(Sub(dialog)
@@ -41,16 +53,20 @@ Public Class UserAndCompanyDataTests
                              dialog.btnSave.PerformClick()
                              Assert.True(File.Exists(DataFile))
                              dialog.txtName.Text = "Second Name"
+                             UserAndCompanyDataModule.YEF = True
                              dialog.btnSave.PerformClick()
+                             Assert.True(UserAndCompanyDataModule.YEF)
                              dialog.btnCancel.PerformClick()
                          End Sub)
             UserAndCompanyDataModule.Name = ""
             UserAndCompanyDataModule.City = ""
+            UserAndCompanyDataModule.YEF = False
             Main.Close()
             Dim nextStart = Global.WindowsApplication1.My.MyProject.Forms.Form1
             nextStart.Show()
             Assert.Equal("Second Name", UserAndCompanyDataModule.Name)
             Assert.Equal("First City", UserAndCompanyDataModule.City)
+            Assert.True(UserAndCompanyDataModule.YEF)
         Finally
             File.Delete(DataFile)
         End Try
