@@ -268,10 +268,29 @@ Partial Public Class Form1
         ' * Analogue output-Flow
         ' ****************************************************************************************************
 #Region "ANALOGUE OUTPUT-FLOW"
-        ' SpanUnitPrint is assigned only when output 1 shows flow and a range button is checked.
-        ' Otherwise it stays 0, and the pressure-loss lines further down print "@ 0".
+        ' SpanUnitPrint is the span of the checked range, which the pressure-loss lines further
+        ' down print.
         Dim SpanUnitPrint As Double
         Dim SpanUnitPrintLow As Double
+        If RadioButton3.Checked = True Then
+            ' Decimal.Parse reads the label text with the current culture. A label that does
+            ' not hold a number throws FormatException, and the page is not completed.
+            SpanUnitPrint = CDbl(Decimal.Parse(Label21.Text))
+            SpanUnitPrintLow = CDbl(Decimal.Parse(Label16.Text))
+        End If
+        If RadioButton4.Checked = True Then
+            SpanUnitPrint = CDbl(Decimal.Parse(Label22.Text))
+            SpanUnitPrintLow = CDbl(Decimal.Parse(Label17.Text))
+        End If
+        If RadioButton5.Checked = True Then
+            SpanUnitPrint = CDbl(Decimal.Parse(Label23.Text))
+            SpanUnitPrintLow = CDbl(Decimal.Parse(Label18.Text))
+        End If
+        If RadioButton6.Checked = True Then
+            SpanUnitPrint = CDbl(Decimal.Parse(Label24.Text))
+            SpanUnitPrintLow = CDbl(Decimal.Parse(Label19.Text))
+        End If
+
         ' Output 1 draws its range on row 0.58 and its accuracy on row 0.595 in the smaller
         ' DateFont. The temperature option (RadioButton12) writes to the same two rows.
         If RadioButton11.Checked = True Then
@@ -281,25 +300,6 @@ Partial Public Class Form1
             e.Graphics.DrawString("Analogue Output 1 (4..20mA):", SubTitleFont, Brushes.Black, xPosition, yPosition)
             xPosition = CInt(0.35 * Length)
             yPosition = CInt(0.58 * Width)
-            If RadioButton3.Checked = True Then
-                ' Decimal.Parse reads the label text with the current culture. A label that does
-                ' not hold a number throws FormatException, and the page is not completed.
-                SpanUnitPrint = CDbl(Decimal.Parse(Label21.Text))
-                SpanUnitPrintLow = CDbl(Decimal.Parse(Label16.Text))
-            End If
-            If RadioButton4.Checked = True Then
-                SpanUnitPrint = CDbl(Decimal.Parse(Label22.Text))
-                SpanUnitPrintLow = CDbl(Decimal.Parse(Label17.Text))
-            End If
-            If RadioButton5.Checked = True Then
-                SpanUnitPrint = CDbl(Decimal.Parse(Label23.Text))
-                SpanUnitPrintLow = CDbl(Decimal.Parse(Label18.Text))
-            End If
-            If RadioButton6.Checked = True Then
-                SpanUnitPrint = CDbl(Decimal.Parse(Label24.Text))
-                SpanUnitPrintLow = CDbl(Decimal.Parse(Label19.Text))
-            End If
-
             ' Label16 to Label19 hold the spans in kg/h, and Label21 to Label24 hold the same
             ' spans in the unit chosen in ComboBox5. Each range button pairs one of each.
             If RadioButton3.Checked = True Then

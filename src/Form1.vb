@@ -68,7 +68,7 @@ Partial Public Class Form1
         Call Module1.BerechneStandarddichte()
         ' losgehts reads TextBox4 back into NormDichte, so the value written here is what the next
         ' calculation uses.
-        TextBox4.Text = Format(StandardDichte, "0.###")
+        TextBox4.Text = Format(NormDichte, "0.###")
 
         Call losgehts()
     End Sub
@@ -252,15 +252,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ReadOberflaeche()
-        ' The empty branches only stop the read. If one of the seven fields is blank, nothing is
-        ' converted and nothing is reported. Non-numeric text reaching CDec throws instead.
-        If TextBox1.Text = "" Then
-        ElseIf TextBox2.Text = "" Then
-        ElseIf TextBox3.Text = "" Then
-        ElseIf TextBox4.Text = "" Then
-        ElseIf TextBox5.Text = "" Then
-        ElseIf TextBox6.Text = "" Then
-        ElseIf TextBox7.Text = "" Then
+        ' The empty branches only stop the read. If one of the seven fields is blank or not a
+        ' number, nothing is converted and nothing is reported.
+        If Not IsNumeric(TextBox1.Text) Then
+        ElseIf Not IsNumeric(TextBox2.Text) Then
+        ElseIf Not IsNumeric(TextBox3.Text) Then
+        ElseIf Not IsNumeric(TextBox4.Text) Then
+        ElseIf Not IsNumeric(TextBox5.Text) Then
+        ElseIf Not IsNumeric(TextBox6.Text) Then
+        ElseIf Not IsNumeric(TextBox7.Text) Then
         Else
             PipeInsideDiameter = CDec(TextBox1.Text)
             ChannelInsideB = CDec(TextBox2.Text)
@@ -498,7 +498,7 @@ Partial Public Class Form1
             ComboBox3.SelectedIndex = 1
         ElseIf ComboBox1.Text = "DFC-P10 Probe" And Transmitter = "LP-4.5bar abs max" And ProcessDruck > 450 Then
             MsgBox("Please select High Pressure Transmitter")
-            ComboBox1.SelectedIndex = 0
+            ComboBox6.SelectedIndex = 1
         ElseIf ProcessTemp < -40 Then
             MsgBox("minimum temperature is -40°C")
             TextBox6.Text = "-40"

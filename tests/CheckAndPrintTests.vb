@@ -58,7 +58,7 @@ Public Class CheckAndPrintTests
 
         ' 1100 kPa is above the 450 kPa of the LP transmitter.
         Assert.Equal("Please select High Pressure Transmitter", CheckMessage())
-        Choose(Main.ComboBox6, "HP-14bar abs max")
+        Assert.Equal("HP-14bar abs max", Main.ComboBox6.Text)
 
         Main.ComboBox4.SelectedIndex = 1
         Main.TextBox6.Text = "-50"
@@ -110,8 +110,11 @@ Public Class CheckAndPrintTests
     <Fact>
     Public Sub FilePrintPrintsWithoutTheChecksAndExitCloses()
         Main.TextBox5.Text = "0.4"
+        Main.RadioButton12.Checked = True
         Dim page = PrintedLines(Sub() Main.DruckenToolStripMenuItem.PerformClick())
         Assert.Contains("0.4 bar abs", page)
+        ' With temperature on output 1 the pressure loss is still given at the Medium span.
+        Assert.Contains(page, Function(line) line.EndsWith(" mbar @ " & Format(CDbl(Main.Label23.Text), "0.#") & " Nm³/h"))
         Assert.Contains("Pressure Range: 0..4.5 bar abs equal to 0..65.26 PSI", page)
 
         Main.BeendenToolStripMenuItem.PerformClick()

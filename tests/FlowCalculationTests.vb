@@ -71,6 +71,10 @@ Public Class FlowCalculationTests
             Main.Button2.PerformClick()
             AssertShows(expected, Main.Label23)
         Next
+
+        ' A keystroke that leaves no number in the pressure field keeps the last inputs.
+        Main.TextBox5.Text = "200x"
+        AssertShows(expected, Main.Label23)
     End Sub
 
     <Fact>
