@@ -40,7 +40,7 @@ Module ApplicationConfig
 			End If
 			Dim tempFilePath As String = Path.Combine(tempFolder, "ApplicationConfigFile.xml")
 			If File.Exists(tempFilePath) Then
-				Dim XMLReader As XmlTextReader = New XmlTextReader(tempFilePath)
+				Using XMLReader As XmlTextReader = New XmlTextReader(tempFilePath)
 				XMLReader.XmlResolver = Nothing
 				XMLReader.WhitespaceHandling = WhitespaceHandling.None
 				' These three reads assume the file starts with an XML declaration, then the root
@@ -91,7 +91,7 @@ Module ApplicationConfig
 							XMLReader.Read()
 					End Select
 				End While
-				XMLReader.Close()
+				End Using
 			End If
 		Catch ex As Exception
 			' Fields read before the error keep their values.
@@ -110,6 +110,7 @@ Module ApplicationConfig
 		gr_dest.DrawImage(img_src, 0, 0, bmp2.Width + 1, bmp2.Height + 1)
 
 		gr_dest.Dispose()
+		img_src.Dispose()
 
 		Return bmp2
 	End Function

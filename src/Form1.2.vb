@@ -56,16 +56,17 @@ Partial Public Class Form1
         If File.Exists(ApplicationConfig.CompanyLogoPath) Then
             myImage = Bitmap.FromFile(ApplicationConfig.CompanyLogoPath)
 
-            ' The logo is resized to 179 x 54 only when both its height and width differ from
-            ' those values. A logo matching either one is drawn at its own size.
-            If myImage.Height <> 54 And myImage.Width <> 179 Then
+            ' The logo is resized to 179 x 54 whenever its height or width differs from those
+            ' values.
+            If myImage.Height <> 54 Or myImage.Width <> 179 Then
                 Dim resizedImage As Bitmap = ApplicationConfig.ResizeImage(myImage, 179, 54)
 
                 e.Graphics.DrawImage(resizedImage, xPosition, yPosition)
 
             Else
-                e.Graphics.DrawImage(Bitmap.FromFile(ApplicationConfig.CompanyLogoPath), xPosition, yPosition)
+                e.Graphics.DrawImage(myImage, xPosition, yPosition)
             End If
+            myImage.Dispose()
 
         End If
 

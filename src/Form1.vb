@@ -79,6 +79,7 @@ Partial Public Class Form1
             Dim mybmp As Bitmap
             mybmp = Image.FromFile(ApplicationConfig.LogoPath)
             Me.Icon = Icon.FromHandle(mybmp.GetHicon)
+            mybmp.Dispose()
         End If
         Me.Text = ApplicationConfig.Title
         If IO.File.Exists(ApplicationConfig.CompanyLogoPath) Then

@@ -8,9 +8,7 @@ Public NotInheritable Class SplashScreen1
         If ApplicationConfig.Title <> "" Then ApplicationTitle.Text = ApplicationConfig.Title Else ApplicationTitle.Text = Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
         If File.Exists(ApplicationConfig.LogoPath) Then
             MainLayoutPanel.BackgroundImage = Image.FromFile(ApplicationConfig.LogoPath)
-            'Seitenverhältnis beibehalten
-            If MainLayoutPanel.BackgroundImage.Height <> 275 AndAlso MainLayoutPanel.BackgroundImage.Width <> 246 Then
-                ' Resized only when the height is not 275 and the width is not 246.
+            If MainLayoutPanel.BackgroundImage.Height <> 275 OrElse MainLayoutPanel.BackgroundImage.Width <> 246 Then
                 MainLayoutPanel.BackgroundImage = ApplicationConfig.ResizeImage(MainLayoutPanel.BackgroundImage, 246, 275)
             End If
         End If

@@ -158,6 +158,7 @@ Public Class UserAndCompanyData
             Dim b As Bitmap = CType(Image.FromFile(ApplicationConfig.LogoPath), Bitmap)
             Dim ic As Icon = Icon.FromHandle(b.GetHicon())
             Me.Icon = ic
+            b.Dispose()
         End If
 
         GetDataFromModule()
