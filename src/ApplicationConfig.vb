@@ -102,8 +102,7 @@ Module ApplicationConfig
 	Public Function ResizeImage(ByVal img As Image, ByVal width As Integer, ByVal height As Integer) As Image
 		Dim gr_dest As Graphics
 		Dim img_src As New Bitmap(img)
-		' This always equals width by height.
-		Dim bmp2 As New Bitmap(width - img_src.Width + img_src.Width, height - img_src.Height + img_src.Height)
+		Dim bmp2 As New Bitmap(width, height)
 
 		gr_dest = Graphics.FromImage(bmp2)
 		' The one-pixel overdraw falls outside the bitmap and is clipped.
