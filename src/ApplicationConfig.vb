@@ -35,9 +35,6 @@ Module ApplicationConfig
 
 			' ApplicationConfigFile.xml is read from the folder of the executing assembly
 			Dim tempFolder As String = Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase()).LocalPath)
-			If tempFolder.StartsWith("file:\") Then
-				tempFolder = tempFolder.Substring(6)
-			End If
 			Dim tempFilePath As String = Path.Combine(tempFolder, "ApplicationConfigFile.xml")
 			If File.Exists(tempFilePath) Then
 				Using XMLReader As XmlTextReader = New XmlTextReader(tempFilePath)

@@ -170,9 +170,6 @@ Module UserAndCompanyDataModule
         Dim currentPath As String = String.Empty
         Try
             currentPath = System.IO.Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath)
-            If currentPath.StartsWith("file:\") Then
-                currentPath = currentPath.Substring(6)
-            End If
         Catch ex As Exception
 
         End Try
