@@ -106,7 +106,7 @@ Public Class UserAndCompanyData
         CustPhone = UserAndCompanyTabControl.TabPages(2).Controls(5).Text
         Project = UserAndCompanyTabControl.TabPages(2).Controls(6).Text
         JobNo = UserAndCompanyTabControl.TabPages(2).Controls(7).Text
-        Tag = UserAndCompanyTabControl.TabPages(2).Controls(8).Text
+        TagNo = UserAndCompanyTabControl.TabPages(2).Controls(8).Text
         SerialNo = UserAndCompanyTabControl.TabPages(2).Controls(9).Text
         Certificates = UserAndCompanyTabControl.TabPages(2).Controls(10).Text
         DateAndTime = UserAndCompanyTabControl.TabPages(2).Controls(11).Text
@@ -138,7 +138,7 @@ Public Class UserAndCompanyData
         UserAndCompanyDataModule.CustPhone = CustPhone
         UserAndCompanyDataModule.Project = Project
         UserAndCompanyDataModule.JobNo = JobNo
-        UserAndCompanyDataModule.TagNo = CStr(Tag)
+        UserAndCompanyDataModule.TagNo = TagNo
         UserAndCompanyDataModule.SerialNo = SerialNo
         UserAndCompanyDataModule.Certificates = Certificates
         UserAndCompanyDataModule.DateAndTime = DateAndTime
@@ -156,8 +156,7 @@ Public Class UserAndCompanyData
         ' file open for as long as the bitmap exists.
         If System.IO.File.Exists(ApplicationConfig.LogoPath) Then
             Dim b As Bitmap = CType(Image.FromFile(ApplicationConfig.LogoPath), Bitmap)
-            Dim ic As Icon = Icon.FromHandle(b.GetHicon())
-            Me.Icon = ic
+            Me.Icon = Icon.FromHandle(b.GetHicon())
             b.Dispose()
         End If
 
