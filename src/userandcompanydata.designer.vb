@@ -36,7 +36,7 @@ Partial Class UserAndCompanyData
         Me.txtCompany1 = New System.Windows.Forms.TextBox()
         Me.txtCompany2 = New System.Windows.Forms.TextBox()
         Me.txtStreet = New System.Windows.Forms.TextBox()
-        Me.txtxCountry = New System.Windows.Forms.TextBox()
+        Me.txtCountry = New System.Windows.Forms.TextBox()
         Me.txtCity = New System.Windows.Forms.TextBox()
         Me.txtState = New System.Windows.Forms.TextBox()
         Me.txtPhone = New System.Windows.Forms.TextBox()
@@ -185,7 +185,7 @@ Partial Class UserAndCompanyData
         Me.TabPage2.Controls.Add(Me.txtCompany1)
         Me.TabPage2.Controls.Add(Me.txtCompany2)
         Me.TabPage2.Controls.Add(Me.txtStreet)
-        Me.TabPage2.Controls.Add(Me.txtxCountry)
+        Me.TabPage2.Controls.Add(Me.txtCountry)
         Me.TabPage2.Controls.Add(Me.txtCity)
         Me.TabPage2.Controls.Add(Me.txtState)
         Me.TabPage2.Controls.Add(Me.txtPhone)
@@ -227,12 +227,12 @@ Partial Class UserAndCompanyData
         Me.txtStreet.Size = New System.Drawing.Size(279, 20)
         Me.txtStreet.TabIndex = 10
         '
-        'txtxCountry
+        'txtCountry
         '
-        Me.txtxCountry.Location = New System.Drawing.Point(117, 124)
-        Me.txtxCountry.Name = "txtxCountry"
-        Me.txtxCountry.Size = New System.Drawing.Size(279, 20)
-        Me.txtxCountry.TabIndex = 11
+        Me.txtCountry.Location = New System.Drawing.Point(117, 124)
+        Me.txtCountry.Name = "txtCountry"
+        Me.txtCountry.Size = New System.Drawing.Size(279, 20)
+        Me.txtCountry.TabIndex = 11
         '
         'txtCity
         '
@@ -678,7 +678,7 @@ Partial Class UserAndCompanyData
     Friend WithEvents txtPhone As System.Windows.Forms.TextBox
     Friend WithEvents txtState As System.Windows.Forms.TextBox
     Friend WithEvents txtCity As System.Windows.Forms.TextBox
-    Friend WithEvents txtxCountry As System.Windows.Forms.TextBox
+    Friend WithEvents txtCountry As System.Windows.Forms.TextBox
     Friend WithEvents txtStreet As System.Windows.Forms.TextBox
     Friend WithEvents txtCompany2 As System.Windows.Forms.TextBox
     Friend WithEvents txtCompany1 As System.Windows.Forms.TextBox
