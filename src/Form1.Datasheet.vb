@@ -17,13 +17,6 @@ Partial Public Class Form1
         Dim SubTitleFont As New Font("Arial", 9, FontStyle.Regular)
         Dim DateFont As New Font("Arial", 7, FontStyle.Regular)
         Dim TitleFont2 As New Font("Arial", 11, FontStyle.Bold)
-        Dim SubTitle2Font As New Font("Arial", 9, FontStyle.Bold Or FontStyle.Underline)
-        Dim ParameterFont As New Font("Arial", 9, FontStyle.Bold)
-        Dim DemoFont As New Font("Arial", 7, FontStyle.Bold)
-        Dim SubTitle3Font As New Font("Arial", 16, FontStyle.Regular)
-        Dim SubTitle4Font As New Font("Arial", 10, FontStyle.Regular)
-        Dim SpanLPHighNormal As Double = 2.3458
-        Dim P As New Pen(Color.Black, 5)
         Dim P1 As New Pen(Color.Black, 1)
         Dim Punkt1 As New Point
         Dim Punkt2 As New Point
@@ -272,24 +265,19 @@ Partial Public Class Form1
         ' SpanUnitPrint is the span of the checked range, which the pressure-loss lines further
         ' down print.
         Dim SpanUnitPrint As Double
-        Dim SpanUnitPrintLow As Double
         If RadioButton3.Checked = True Then
             ' Decimal.Parse reads the label text with the current culture. A label that does
             ' not hold a number throws FormatException, and the page is not completed.
-            SpanUnitPrint = CDbl(Decimal.Parse(Label21.Text))
-            SpanUnitPrintLow = CDbl(Decimal.Parse(Label16.Text))
+            SpanUnitPrint = Decimal.Parse(Label21.Text)
         End If
         If RadioButton4.Checked = True Then
-            SpanUnitPrint = CDbl(Decimal.Parse(Label22.Text))
-            SpanUnitPrintLow = CDbl(Decimal.Parse(Label17.Text))
+            SpanUnitPrint = Decimal.Parse(Label22.Text)
         End If
         If RadioButton5.Checked = True Then
-            SpanUnitPrint = CDbl(Decimal.Parse(Label23.Text))
-            SpanUnitPrintLow = CDbl(Decimal.Parse(Label18.Text))
+            SpanUnitPrint = Decimal.Parse(Label23.Text)
         End If
         If RadioButton6.Checked = True Then
-            SpanUnitPrint = CDbl(Decimal.Parse(Label24.Text))
-            SpanUnitPrintLow = CDbl(Decimal.Parse(Label19.Text))
+            SpanUnitPrint = Decimal.Parse(Label24.Text)
         End If
 
         ' Output 1 draws its range on row 0.58 and its accuracy on row 0.595 in the smaller
@@ -625,10 +613,6 @@ Partial Public Class Form1
 
         yPosition = CInt(0.5 * Width)
         e.Graphics.DrawString(Format((Druckverlust / 1600), "0.#") & " mbar @ " & Format(SpanUnitPrint / 4, "0.# ") & ComboBox5.Text, SubTitleFont, Brushes.Black, xPosition, yPosition)
-
-        xPosition = CInt(0.5 * Length)
-        yPosition = CInt(0.515 * Width)
-        xPosition = CInt(0.74 * Length)
 
         ' Horizontal rules at 0.41, 0.575, 0.68 and 0.815 of the page height span 0.11 to 0.89 of
         ' the width. They separate the header, process data, analogue outputs and settings bands.
