@@ -321,9 +321,9 @@ Partial Public Class Form1
 
     Private Sub DruckenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DruckenToolStripMenuItem.Click
         ' Here comes the print dialog 
-        Dim savDlg = New PrintDialog
+        Dim printDlg = New PrintDialog
 
-        With savDlg
+        With printDlg
             .Document = PrintDoc
             If .ShowDialog = DialogResult.OK Then PrintDoc.Print()
         End With
@@ -510,9 +510,9 @@ Partial Public Class Form1
             ComboBox4.SelectedIndex = 0
         Else
 
-            Dim savDlg = New PrintDialog
+            Dim printDlg = New PrintDialog
 
-            With savDlg
+            With printDlg
                 .Document = PrintDoc
                 If .ShowDialog = DialogResult.OK Then PrintDoc.Print()
             End With
