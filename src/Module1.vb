@@ -234,7 +234,7 @@ Module Module1
     End Sub
 
     Sub BerechneFlowfactorProfile()
-        Dim spitzenbuffer As Double
+        Dim eintauchtiefe As Double
 
         'Eintauchtiefe festlegen
 
@@ -242,19 +242,19 @@ Module Module1
         If PipeInsideDiameter < 108 Then
             ' Depth is 15 mm below a 108 mm bore, bore − 93 up to 186 mm (rising from 15 to 93
             ' without a jump), and 93 mm beyond that.
-            spitzenbuffer = 15
+            eintauchtiefe = 15
         ElseIf PipeInsideDiameter < 186 Then
-            spitzenbuffer = PipeInsideDiameter - 93
+            eintauchtiefe = PipeInsideDiameter - 93
         Else
-            spitzenbuffer = 93
+            eintauchtiefe = 93
         End If
 
-        If spitzenbuffer <= 0.5 * PipeInsideDiameter Then
+        If eintauchtiefe <= 0.5 * PipeInsideDiameter Then
             ' EintauchRadius is the depth as a fraction of the radius, taken from the nearer wall.
             ' A 150 mm bore gives depth 57, ratio 0.76, u ≈ 1.059 and a factor ≈ 0.944.
-            EintauchRadius = spitzenbuffer / (0.5 * PipeInsideDiameter)
+            EintauchRadius = eintauchtiefe / (0.5 * PipeInsideDiameter)
         Else
-            EintauchRadius = (PipeInsideDiameter - spitzenbuffer) / (0.5 * PipeInsideDiameter)
+            EintauchRadius = (PipeInsideDiameter - eintauchtiefe) / (0.5 * PipeInsideDiameter)
         End If
 
         'profilfaktor polynom berechnen
@@ -345,11 +345,11 @@ Module Module1
     End Sub
 
     Sub BerechneFlowfactorStandardDichte()
-        Dim d32 As Double
-        ' d32 is the 1.2929 reference density moved to standard conditions. The factor is the root
-        ' of the density ratio, so a gas twice as dense gives 1.414.
-        d32 = 1.2929 * StandardDruck / 101.325 / (StandardTemp + 273.15) * 273.15
-        FlowFactorStandardDichte = (StandardDichte / d32) ^ (0.5)
+        Dim referenceDichte As Double
+        ' referenceDichte is the 1.2929 reference density moved to standard conditions. The factor
+        ' is the root of the density ratio, so a gas twice as dense gives 1.414.
+        referenceDichte = 1.2929 * StandardDruck / 101.325 / (StandardTemp + 273.15) * 273.15
+        FlowFactorStandardDichte = (StandardDichte / referenceDichte) ^ (0.5)
         ' ProcessDichte is set here as a side effect; BerechneDruckverlust and berechnedp read it.
         ProcessDichte = StandardDichte * ProcessDruck / StandardDruck * (StandardTemp + 273.15) / (ProcessTemp + 273.15)
     End Sub
@@ -453,77 +453,77 @@ Module Module1
             m2 = (PipeInsideDiameter) ^ 2 * (1 - u)
 
 
-            Dim lowboundarym, highboundarym, lowboundaryd32, highboundaryd32 As Double
+            Dim lowboundarym, highboundarym, lowboundaryArea, highboundaryArea As Double
 
 
             lowboundarym = 77.8 'Flows extended, not efficient since relicts of old spreadsheet
             highboundarym = 141.2
-            lowboundaryd32 = 239.2
-            highboundaryd32 = 359.6
+            lowboundaryArea = 239.2
+            highboundaryArea = 359.6
             ' Each later If overrides the earlier ones, so the diameter thresholds must stay in
             ' ascending order. Each segment pairs an m2 range with a flow range.
             If PipeInsideDiameter > 28.5 Then
                 highboundarym = 553.27
                 lowboundarym = 141.2
-                highboundaryd32 = 2019.25
-                lowboundaryd32 = 359.6
+                highboundaryArea = 2019.25
+                lowboundaryArea = 359.6
             End If
             If PipeInsideDiameter > 54.45 Then
                 lowboundarym = 553.27
                 highboundarym = 1364.91
-                lowboundaryd32 = 2019.25
-                highboundaryd32 = 5345.7
+                lowboundaryArea = 2019.25
+                highboundaryArea = 5345.7
             End If
 
             If PipeInsideDiameter > 82.66 Then
                 highboundarym = 2385
                 lowboundarym = 1364.91
-                highboundaryd32 = 9817
-                lowboundaryd32 = 5345.7
+                highboundaryArea = 9817
+                lowboundaryArea = 5345.7
             End If
 
             If PipeInsideDiameter > 106.89 Then
                 lowboundarym = 2385
                 highboundarym = 4584.1035
-                lowboundaryd32 = 9817
-                highboundaryd32 = 20473
+                lowboundaryArea = 9817
+                highboundaryArea = 20473
             End If
 
             If PipeInsideDiameter > 148.6 Then
                 lowboundarym = 4584.1035
                 highboundarym = 5756.177857
-                highboundaryd32 = 24184
-                lowboundaryd32 = 20473
+                highboundaryArea = 24184
+                lowboundaryArea = 20473
             End If
 
             If PipeInsideDiameter > 160.6 Then
                 highboundarym = 9437.835795
                 lowboundarym = 5756.177857
-                highboundaryd32 = 40914
-                lowboundaryd32 = 24184
+                highboundaryArea = 40914
+                lowboundaryArea = 24184
             End If
 
             If PipeInsideDiameter > 206.21 Then
                 lowboundarym = 9437.835795
                 highboundarym = 18070.51735
-                lowboundaryd32 = 40914
-                highboundaryd32 = 88391
+                lowboundaryArea = 40914
+                highboundaryArea = 88391
             End If
             If PipeInsideDiameter > 300 Then
                 highboundarym = 52006.92353
                 lowboundarym = 18070.51735
-                highboundaryd32 = 248391
-                lowboundaryd32 = 88391
+                highboundaryArea = 248391
+                lowboundaryArea = 88391
             End If
             If PipeInsideDiameter >= 500 Then
                 lowboundarym = 52006.92353
                 highboundarym = 1977530.76
-                lowboundaryd32 = 248391
-                highboundaryd32 = 8998392
+                lowboundaryArea = 248391
+                highboundaryArea = 8998392
             End If
             ' Linear interpolation inside the segment. For 50 mm: 141.2 + 412.07 × (1636.8 −
             ' 359.6) / 1659.65 ≈ 458.3, before the factors below.
-            MediumFlow = lowboundarym + (highboundarym - lowboundarym) * (m2 - lowboundaryd32) / (highboundaryd32 - lowboundaryd32)
+            MediumFlow = lowboundarym + (highboundarym - lowboundarym) * (m2 - lowboundaryArea) / (highboundaryArea - lowboundaryArea)
 
             MediumFlow = MediumFlow * FLowFactorImproveIt
             MediumFlow = MediumFlow * 1.2929
