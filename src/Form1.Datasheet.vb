@@ -55,7 +55,7 @@ Partial Public Class Form1
                 Dim resizedImage As Bitmap = ApplicationConfig.ResizeImage(myImage, 179, 54)
 
                 e.Graphics.DrawImage(resizedImage, xPosition, yPosition)
-
+                resizedImage.Dispose()
             Else
                 e.Graphics.DrawImage(myImage, xPosition, yPosition)
             End If
