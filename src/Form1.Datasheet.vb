@@ -35,9 +35,6 @@ Partial Public Class Form1
         ' of an inch, so on a page 800 wide, 0.7 * Length puts the right-hand column at x = 560.
         Length = PageSettings.PrintableArea.Width
         Width = PageSettings.PrintableArea.Height
-        Dim x0, y0 As Integer
-        x0 = PageSettings.Margins.Left
-        y0 = PageSettings.Margins.Top
         PageSettings = Nothing
 
         'Defining the picture box location and size
